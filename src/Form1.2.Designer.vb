@@ -1,0 +1,49 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents pic_Thumbnail As System.Windows.Forms.PictureBox
+    Friend WithEvents pic_PatternView As System.Windows.Forms.PictureBox
+    Public WithEvents TimerAppRuntime As System.Windows.Forms.Timer
+    Friend WithEvents TimerSelection As System.Windows.Forms.Timer
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents mnu_FILE As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_FILE_Open As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_FILE_SAVE As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_FILE_Exit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_HELP As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_HELP_About As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_HELP_DisplayLicense As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents pic_Style1 As System.Windows.Forms.PictureBox
+    Friend WithEvents pic_Style2 As System.Windows.Forms.PictureBox
+    Friend WithEvents pic_Style3 As System.Windows.Forms.PictureBox
+    Friend WithEvents pic_Style4 As System.Windows.Forms.PictureBox
+    Friend WithEvents pnl_Style1 As System.Windows.Forms.Panel
+    Friend WithEvents pnl_Style3 As System.Windows.Forms.Panel
+    Friend WithEvents pnl_Style2 As System.Windows.Forms.Panel
+    Friend WithEvents pnl_Style4 As System.Windows.Forms.Panel
+    Friend WithEvents pic_ThumbBorder As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl_SourceFile As System.Windows.Forms.Label
+    Friend WithEvents lbl_SourceSize As System.Windows.Forms.Label
+    Friend WithEvents lbl_SourceLocation As System.Windows.Forms.Label
+    Friend WithEvents lbl_PatternView As System.Windows.Forms.Label
+    Friend WithEvents btn_PatternVerticalSeam As System.Windows.Forms.Button
+    Friend WithEvents btn_PatternRepeated As System.Windows.Forms.Button
+    Friend WithEvents pnl_PanelView As System.Windows.Forms.Panel
+    Friend WithEvents pic_SelectedTexture As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl_SelectedTexture As System.Windows.Forms.Label
+    Friend WithEvents pnl_SelectedTexture As System.Windows.Forms.Panel
+    Friend WithEvents btn_TextureSize128x128 As System.Windows.Forms.Button
+    Friend WithEvents btn_TextureSize16x16 As System.Windows.Forms.Button
+    Friend WithEvents btn_TextureSize32x32 As System.Windows.Forms.Button
+    Friend WithEvents btn_TextureSize64x64 As System.Windows.Forms.Button
+    Friend WithEvents btn_TextureSize256x256 As System.Windows.Forms.Button
+    Friend WithEvents trk_TextureSizeWide As System.Windows.Forms.TrackBar
+    Friend WithEvents trk_TextureSizeHigh As System.Windows.Forms.TrackBar
+    Friend WithEvents btn_TextureSize8x8 As System.Windows.Forms.Button
+    Friend WithEvents btn_PatternMirrored As System.Windows.Forms.Button
+    Friend WithEvents btn_PatternHorizontalSeam As System.Windows.Forms.Button
+    Friend WithEvents pnl_SaveStyles As System.Windows.Forms.Panel
+    Friend WithEvents lbl_SaveStyles As System.Windows.Forms.Label
+    Friend WithEvents pnl_Adjustments As System.Windows.Forms.Panel
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+End Class
