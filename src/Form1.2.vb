@@ -181,7 +181,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub SelectionBox_Update()
+    Private Sub SelectionBox_Update() Handles TimerSelection.Tick
         ' Draw selection box
         SelectionBox_Location = New Point(ThumbImage_Xpix, ThumbImage_Ypix)
         ' The box size is in thumbnail pixels. For example, a 1920-wide source on a 480-wide

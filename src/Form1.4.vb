@@ -248,7 +248,7 @@ Partial Public Class Form1
         End Select
     End Sub
 
-    Private Sub Style_Save(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_Save.Click
+    Private Sub Style_Save(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_Save.Click, mnu_FILE_SAVE.Click
         ' While this flag is True, the style click handlers and this one return at once, so no
         ' second action can start while the save dialog is open.
         If Processing_Actions Then Exit Sub

@@ -175,6 +175,7 @@ Partial Public Class Form1
         ' decimal separator whatever the machine settings are.
         System.Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo("en-US", False)
         System.Threading.Thread.CurrentThread.CurrentUICulture = New System.Globalization.CultureInfo("en-US", False)
+        Application.Run(New Form1())
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -240,6 +241,62 @@ Partial Public Class Form1
 
     End Sub
 
+    Private Sub FILE_Open(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_FILE_Open.Click
+        If Processing_Actions Then Exit Sub
+        Processing_Actions = True
+
+        Dim FileName As New OpenFileDialog
+        FileName.InitialDirectory = OpenSave_Path
+        FileName.Filter = "Image Files (PNG, JPEG, BMP, GIF, TIF)|*.png;*.jpg;*.jpeg;*.bmp;*.gif;*.tif;*.tiff"
+        FileName.Title = "OPEN a Source Image"
+        ' Cancel leaves the current image and the stored folder as they were.
+        If FileName.ShowDialog() = DialogResult.OK Then
+            OpenSave_Path = System.IO.Path.GetDirectoryName(FileName.FileName)
+            SourceImage_Open(FileName.FileName)
+        End If
+
+        Processing_Actions = False
+    End Sub
+
+    ''' <summary>
+    ''' Loads a new source image and rebuilds the labels, thumbnail, selection box, texture, styles
+    ''' and pattern from it, keeping the selection size and clamping its place into the image.
+    ''' </summary>
+    Friend Sub SourceImage_Open(ByVal filename As String)
+        Processing_Actions = True
+        SourceImage = New Bitmap(filename)
+        SourceImage_Filename = System.IO.Path.GetFileName(filename)
+        SourceImage_ShowFilename()
+        SourceImage_UpdateDimensions()
+        Thumbnail_Create()
+        Texture_ResizeButton_ValidateSize()
+        Processing_Actions = False
+    End Sub
+
+    Private Sub FILE_Exit(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_FILE_Exit.Click
+        ' FormClosing asks for confirmation, and Cancel keeps the form open.
+        Me.Close()
+    End Sub
+
+    Private Sub HELP_DisplayLicense(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_HELP_DisplayLicense.Click
+        MessageBox.Show(Program_License, Program_Medium & " License")
+    End Sub
+
+    Private Sub HELP_RegisterProduct(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_HELP_RegisterProduct.Click
+        MessageBox.Show(Program_Registration, "Register " & Program_Medium)
+    End Sub
+
+    Private Sub HELP_Weblink(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_HELP_Weblink.Click
+        System.Diagnostics.Process.Start("http://www.prinodor.com")
+    End Sub
+
+    Private Sub HELP_About(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_HELP_About.Click
+        MessageBox.Show(Program_Description & vbCrLf & vbCrLf _
+                        & Program_Specific & vbCrLf _
+                        & Program_Copyright1 & vbCrLf _
+                        & Program_Copyright2, "About " & Program_Short)
+    End Sub
+
     Private Sub FH_Prepare_Filename()
 
     End Sub
@@ -249,10 +306,9 @@ Partial Public Class Form1
 
         'check for source image file in case we don't need to use default image loaded in durring initialization
         SourceImage_InitFilename()
-        ' The file is looked for in Program_Path, the working directory captured at construction,
-        ' joined with a literal backslash.
-        If System.IO.File.Exists(Program_Path & "\" & SourceImage_Filename) Then
-            filename = Program_Path & "\" & SourceImage_Filename
+        ' The file is looked for in Program_Path, the working directory captured at construction.
+        If System.IO.File.Exists(System.IO.Path.Combine(Program_Path, SourceImage_Filename)) Then
+            filename = System.IO.Path.Combine(Program_Path, SourceImage_Filename)
             ' A Bitmap built from a file path keeps that file locked until the bitmap is disposed.
             Dim image_x As New Bitmap(filename)
             SourceImage = image_x
