@@ -287,7 +287,11 @@ Partial Public Class Form1
     End Sub
 
     Private Sub HELP_Weblink(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_HELP_Weblink.Click
-        System.Diagnostics.Process.Start("http://www.prinodor.com")
+        Try
+            System.Diagnostics.Process.Start("http://www.prinodor.com")
+        Catch ex As System.ComponentModel.Win32Exception
+            System.Diagnostics.Process.Start("xdg-open", "http://www.prinodor.com")
+        End Try
     End Sub
 
     Private Sub HELP_About(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_HELP_About.Click

@@ -86,6 +86,32 @@ Public Class MenuTests
     End Sub
 
     <Fact>
+    Public Sub WeblinkHandsTheMakersSiteToTheBrowser()
+        Dim folder As String = NewFolder()
+        Dim browser As String = Path.Combine(folder, "browser.sh")
+        Dim opened As String = Path.Combine(folder, "opened.txt")
+        File.WriteAllText(browser, "#!/bin/sh" & vbLf & "printf '%s' ""$1"" > '" & opened & "'" & vbLf)
+        Process.Start("chmod", "+x " & browser).WaitForExit()
+        Dim before As String = Environment.GetEnvironmentVariable("BROWSER")
+        Environment.SetEnvironmentVariable("BROWSER", browser)
+        Dim form = ShowForm()
+        Try
+            form.mnu_HELP_Weblink.PerformClick()
+            Dim until As DateTime = DateTime.Now.AddSeconds(5)
+            While Not File.Exists(opened) AndAlso DateTime.Now < until
+                Pump(50)
+            End While
+            Pump(100)
+            Assert.Equal("http://www.prinodor.com", File.ReadAllText(opened))
+            Assert.False(form.IsDisposed)
+            Assert.Equal(1, Application.OpenForms.Count)
+        Finally
+            form.Dispose()
+            Environment.SetEnvironmentVariable("BROWSER", before)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ExitAsksFirstAndCancelKeepsTheFormOpen()
         Dim form = ShowForm()
         Try
