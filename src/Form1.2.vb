@@ -121,7 +121,7 @@ Partial Public Class Form1
         ' The thumbnail is always stretched to 480 × 360 whatever the source aspect ratio, so the
         ' X and Y multipliers differ for sources that are not 4:3.
         ThumbnailImage = New Bitmap(SourceImage, 480, 360)
-        System.Drawing.Graphics.FromImage(ThumbnailImage)
+        System.Drawing.Graphics.FromImage(ThumbnailImage).Dispose()
         ThumbImage = ThumbnailImage
         pic_Thumbnail.Image = ThumbImage
     End Sub
@@ -186,14 +186,14 @@ Partial Public Class Form1
         SelectionBox_Location = New Point(ThumbImage_Xpix, ThumbImage_Ypix)
         ' The box size is in thumbnail pixels. For example, a 1920-wide source on a 480-wide
         ' thumbnail gives 0.25 × 256 = 64.
-        SelectionBox_Wide = Int(SourceImage_Xmultiplier * Selection_SizeX)
-        SelectionBox_High = Int(SourceImage_Ymultiplier * Selection_SizeY)
+        SelectionBox_Wide = Math.Max(1, Int(SourceImage_Xmultiplier * Selection_SizeX))
+        SelectionBox_High = Math.Max(1, Int(SourceImage_Ymultiplier * Selection_SizeY))
         Dim Style_SelectionBoxLineSize As Integer = 2
         Dim Style_SelectionBoxBlackPen As New Pen(Color.Black, Style_SelectionBoxLineSize)
         Style_SelectionBoxBlackPen.DashStyle = Drawing2D.DashStyle.Dot
         Dim Style_SelectionBoxWhitePen As New Pen(Color.White, Style_SelectionBoxLineSize)
         Style_SelectionBoxWhitePen.DashStyle = Drawing2D.DashStyle.Dot
-        ' Bitmap rejects a zero width or height, so both box dimensions must come out at least 1.
+        ' Bitmap rejects a zero width or height, so both box dimensions are kept at least 1.
         Dim SelectionBox_ToggleImage As New Bitmap(SelectionBox_Wide, SelectionBox_High)
         Dim SelectionBox_ToggleGraphics As Graphics = Drawing.Graphics.FromImage(SelectionBox_ToggleImage)
 
@@ -219,8 +219,12 @@ Partial Public Class Form1
                                                                SelectionBox_High - Style_SelectionBoxLineSize + 1) _
                                                                )
         End Select
+        Dim SelectionBox_OldImage As Image = pic_SelectedArea.Image
         pic_SelectedArea.Image = SelectionBox_ToggleImage
-
+        If SelectionBox_OldImage IsNot Nothing Then SelectionBox_OldImage.Dispose()
+        SelectionBox_ToggleGraphics.Dispose()
+        Style_SelectionBoxBlackPen.Dispose()
+        Style_SelectionBoxWhitePen.Dispose()
 
     End Sub
 
@@ -286,13 +290,14 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Texture_Update()
         Dim Selection_Rectangle As System.Drawing.Rectangle
-        Dim Texture_Default As New Bitmap(Selection_SizeX, Selection_SizeX)
+        Dim Texture_Default As New Bitmap(Selection_SizeX, Selection_SizeY)
 
         ' Set the size and location of the texture rectangle to be selected
         Selection_Rectangle = New System.Drawing.Rectangle(SourceImage_Xpix, SourceImage_Ypix, Selection_SizeX, Selection_SizeY)
 
         ' BitmapConverted is the image that the texture will be drawn to
         Dim BitmapConverted As Bitmap = System.Drawing.Image.FromHbitmap(Texture_Default.GetHbitmap())
+        Texture_Default.Dispose()
 
         ' Create the texture rectangle to be selected
         Dim Texture_Rectangle As New Rectangle(0, 0, Selection_SizeX, Selection_SizeY)

@@ -218,12 +218,12 @@ Partial Public Class Form1
             ' matters. The reset to (0, 0) is tested only when the first test fails. If none of
             ' the three tests matches, the position is left as it is.
             Select Case True
-                Case SourceImage_Ypix < SourceImage_High - Selection_SizeX - 1
+                Case SourceImage_Ypix < SourceImage_High - Selection_SizeY - 1
                     SourceImage_Ypix += Selection_SizeY
                 Case SourceImage_Xpix = SourceImage_Wide - Selection_SizeX - 1 And SourceImage_Ypix = SourceImage_High - Selection_SizeY - 1
                     SourceImage_Xpix = 0
                     SourceImage_Ypix = 0
-                Case SourceImage_Ypix = SourceImage_High - Selection_SizeX - 1
+                Case SourceImage_Ypix = SourceImage_High - Selection_SizeY - 1
                     SourceImage_Xpix += Selection_SizeX
                     SourceImage_Ypix = 0
             End Select
@@ -335,8 +335,10 @@ Partial Public Class Form1
                 Dim NoBorder_Brush As SolidBrush = New SolidBrush(Border_Trans)
                 Dim NoBorder_Graphic As Graphics = Graphics.FromImage(Border_Frame_Bmp)
                 NoBorder_Graphic.FillRectangle(NoBorder_Brush, NoBorder)
+                If Border_Frame IsNot Nothing Then Border_Frame.Dispose()
                 Border_Frame = Border_Frame_Bmp
                 NoBorder_Graphic.Dispose()
+                NoBorder_Brush.Dispose()
             Case Border_Type = 1
                 ' The pen is centred on the rectangle edge, so roughly half of Border_Size falls
                 ' outside the bitmap on each side. A track bar value of 3 gives a 6-pixel pen and
@@ -349,8 +351,11 @@ Partial Public Class Form1
                 Dim Border_Graphic As Graphics = Graphics.FromImage(Border_Frame_Bmp)
                 Border_Graphic.FillRectangle(NoBorder_Brush, NoBorder)
                 Border_Graphic.DrawRectangle(Border_Line, New Rectangle(0, 0, B_Width, B_High))
+                If Border_Frame IsNot Nothing Then Border_Frame.Dispose()
                 Border_Frame = Border_Frame_Bmp
                 Border_Graphic.Dispose()
+                NoBorder_Brush.Dispose()
+                Border_Line.Dispose()
         End Select
     End Sub
     Public Function Border_Image(ByVal image_in As Bitmap) As Bitmap
@@ -390,6 +395,7 @@ Partial Public Class Form1
     Public Function Border_Updater(ByVal b_wide As Integer, ByVal b_high As Integer) As Object
         ' Any type other than 0 or 1 falls to Case Else and gets the plain key-colour frame, so
         ' after MakeTransparent it shows no border.
+        If Border_Frame IsNot Nothing Then Border_Frame.Dispose()
         Select Case True
             Case Border_Type = 0
                 Dim Border_Frame_Bmp As Bitmap = New Bitmap(b_wide, b_high)
@@ -399,6 +405,7 @@ Partial Public Class Form1
                 NoBorder_Graphic.FillRectangle(NoBorder_Brush, NoBorder)
                 Border_Frame = Border_Frame_Bmp
                 NoBorder_Graphic.Dispose()
+                NoBorder_Brush.Dispose()
             Case Border_Type = 1
                 Dim Border_Line As Pen = New Pen(Border_Color, Border_Size)
                 Border_Line.DashStyle = Drawing2D.DashStyle.Solid
@@ -410,6 +417,8 @@ Partial Public Class Form1
                 Border_Graphic.DrawRectangle(Border_Line, New Rectangle(0, 0, b_wide, b_high))
                 Border_Frame = Border_Frame_Bmp
                 Border_Graphic.Dispose()
+                NoBorder_Brush.Dispose()
+                Border_Line.Dispose()
             Case Else
                 Dim Border_Frame_Bmp As Bitmap = New Bitmap(b_wide, b_high)
                 Dim NoBorder As Rectangle = New Rectangle(0, 0, b_wide, b_high)
@@ -418,6 +427,7 @@ Partial Public Class Form1
                 NoBorder_Graphic.FillRectangle(NoBorder_Brush, NoBorder)
                 Border_Frame = Border_Frame_Bmp
                 NoBorder_Graphic.Dispose()
+                NoBorder_Brush.Dispose()
         End Select
         Return (0)
     End Function
@@ -636,6 +646,7 @@ Partial Public Class Form1
                 GPattern.DrawImage(Save_Style, Stylearea, PatternArea, GraphicsUnit.Pixel)
             Next
         Next
+        GPattern.Dispose()
         pic_PatternView.Image = PatternImage
     End Sub
     Private Sub Pattern_Repeated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_PatternRepeated.Click

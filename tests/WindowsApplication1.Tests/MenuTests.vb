@@ -28,6 +28,15 @@ Public Class MenuTests
             Assert.Equal(Pixel(198, 148, 200), CType(form.Texture_Selected, Bitmap).GetPixel(63, 63))
             Assert.Equal(Pixel(135, 85, 200), CType(form.Save_Style1, Bitmap).GetPixel(0, 0))
             Assert.Equal(New Point(form.ThumbImage_Xpix, form.ThumbImage_Ypix), form.pic_SelectedArea.Location)
+
+            ' An 8-pixel tile of a 3900-wide image is under one thumbnail pixel wide; the box keeps 1.
+            Dim wide As String = Path.Combine(folder, "wide.png")
+            Using blank As New Bitmap(3900, 100)
+                blank.Save(wide, Imaging.ImageFormat.Png)
+            End Using
+            form.btn_TextureSize8x8.PerformClick()
+            form.SourceImage_Open(wide)
+            Assert.Equal(New Size(1, 28), form.pic_SelectedArea.Size)
         Finally
             form.Dispose()
         End Try

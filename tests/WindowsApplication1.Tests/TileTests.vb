@@ -20,6 +20,19 @@ Public Class TileTests
             Assert.Equal("16 x 16", form.lbl_TextureSize.Text)
             Assert.Equal(form.trk_TextureSizeHigh.Maximum - 1, form.trk_TextureSizeHigh.Value)
             Assert.Equal(New Size(16, 16), form.Save_Style1.Size)
+
+            ' Unlocked, the trackbars pick a 32 wide by 128 high tile.
+            form.Selection_XYlocked = False
+            form.trk_TextureSizeWide.Value = 3
+            form.trk_TextureSizeHigh.Value = form.trk_TextureSizeHigh.Maximum - 4
+            Assert.Equal("32 x 128", form.lbl_TextureSize.Text)
+            Assert.Equal(New Size(32, 128), form.Texture_Selected.Size)
+            Assert.Equal(Pixel(0, 120, 100), CType(form.Texture_Selected, Bitmap).GetPixel(0, 120))
+            ' Block down reaches the last row (150 - 128 - 1), then wraps to the top of the next column.
+            form.btn_AdjustSelectionBD.PerformClick()
+            Assert.Equal("X: 0    Y: 21", form.lbl_SourceLocation.Text)
+            form.btn_AdjustSelectionBD.PerformClick()
+            Assert.Equal("X: 32    Y: 0", form.lbl_SourceLocation.Text)
         Finally
             form.Dispose()
         End Try
