@@ -1,4 +1,7 @@
 Imports System.Text
+Imports WindowsApplication1.clsMain
+Imports System.Math
+Imports Microsoft.Win32
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class Form1
