@@ -290,14 +290,14 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Texture_Update()
         Dim Selection_Rectangle As System.Drawing.Rectangle
-        Dim Texture_Default As New Bitmap(Selection_SizeX, Selection_SizeY)
+        Dim Texture_Blank As New Bitmap(Selection_SizeX, Selection_SizeY)
 
         ' Set the size and location of the texture rectangle to be selected
         Selection_Rectangle = New System.Drawing.Rectangle(SourceImage_Xpix, SourceImage_Ypix, Selection_SizeX, Selection_SizeY)
 
         ' BitmapConverted is the image that the texture will be drawn to
-        Dim BitmapConverted As Bitmap = System.Drawing.Image.FromHbitmap(Texture_Default.GetHbitmap())
-        Texture_Default.Dispose()
+        Dim BitmapConverted As Bitmap = System.Drawing.Image.FromHbitmap(Texture_Blank.GetHbitmap())
+        Texture_Blank.Dispose()
 
         ' Create the texture rectangle to be selected
         Dim Texture_Rectangle As New Rectangle(0, 0, Selection_SizeX, Selection_SizeY)

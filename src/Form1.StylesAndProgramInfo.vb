@@ -258,46 +258,46 @@ Partial Public Class Form1
 
         'SAVE functions are disabled in the DEMO version
         If Not Program_Mode = "DEMO" Then
-            'Place holder for button image
-            Dim btn_img As Bitmap = New Bitmap(Save_Style.Width, Save_Style.Height)
+            'The image of the chosen style
+            Dim Save_Image As Bitmap = New Bitmap(Save_Style.Width, Save_Style.Height)
             'Prepare Save image for SAVE --- fills in the correct Save_Style
             Select Case True
                 Case (Style_Current = 1)
-                    btn_img = Save_Style1
+                    Save_Image = Save_Style1
                 Case (Style_Current = 2)
-                    btn_img = Save_Style2
+                    Save_Image = Save_Style2
                 Case (Style_Current = 3)
-                    btn_img = Save_Style3
+                    Save_Image = Save_Style3
                 Case (Style_Current = 4)
-                    btn_img = Save_Style4
+                    Save_Image = Save_Style4
                 Case Else
-                    btn_img = Save_Style1
+                    Save_Image = Save_Style1
             End Select
 
-            Dim FileName As New SaveFileDialog
-            FileName.InitialDirectory = OpenSave_Path
-            FileName.Filter = "PNG Image|*.png|JPEG Image|*.jpg|Bitmap Image|*.bmp|GIF Image|*.gif|TIF|*.tif"
-            FileName.Title = "SAVE Your Extracted Texture"
-            FileName.ShowDialog()
-            ' Cancelling the dialog leaves FileName empty, so nothing is written and the stored
+            Dim SaveDialog As New SaveFileDialog
+            SaveDialog.InitialDirectory = OpenSave_Path
+            SaveDialog.Filter = "PNG Image|*.png|JPEG Image|*.jpg|Bitmap Image|*.bmp|GIF Image|*.gif|TIF|*.tif"
+            SaveDialog.Title = "SAVE Your Extracted Texture"
+            SaveDialog.ShowDialog()
+            ' Cancelling the dialog leaves the file name empty, so nothing is written and the stored
             ' folder stays as it was.
-            If Not FileName.FileName = "" Then
+            If Not SaveDialog.FileName = "" Then
                 ' The folder is remembered so the next save dialog opens there.
-                OpenSave_Path = Path.GetDirectoryName(FileName.FileName)
-                Dim strm As FileStream = CType(FileName.OpenFile(), FileStream)
+                OpenSave_Path = Path.GetDirectoryName(SaveDialog.FileName)
+                Dim strm As FileStream = CType(SaveDialog.OpenFile(), FileStream)
                 ' FilterIndex is 1-based and follows the order of the Filter string. The encoder
                 ' comes from the chosen filter, not from the extension typed in the file name.
-                Select Case FileName.FilterIndex
+                Select Case SaveDialog.FilterIndex
                     Case 1
-                        btn_img.Save(strm, System.Drawing.Imaging.ImageFormat.Png)
+                        Save_Image.Save(strm, System.Drawing.Imaging.ImageFormat.Png)
                     Case 2
-                        btn_img.Save(strm, System.Drawing.Imaging.ImageFormat.Jpeg)
+                        Save_Image.Save(strm, System.Drawing.Imaging.ImageFormat.Jpeg)
                     Case 3
-                        btn_img.Save(strm, System.Drawing.Imaging.ImageFormat.Bmp)
+                        Save_Image.Save(strm, System.Drawing.Imaging.ImageFormat.Bmp)
                     Case 4
-                        btn_img.Save(strm, System.Drawing.Imaging.ImageFormat.Gif)
+                        Save_Image.Save(strm, System.Drawing.Imaging.ImageFormat.Gif)
                     Case 5
-                        btn_img.Save(strm, System.Drawing.Imaging.ImageFormat.Tiff)
+                        Save_Image.Save(strm, System.Drawing.Imaging.ImageFormat.Tiff)
                 End Select
                 strm.Close()
             End If

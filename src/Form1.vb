@@ -248,14 +248,14 @@ Partial Public Class Form1
         If Processing_Actions Then Exit Sub
         Processing_Actions = True
 
-        Dim FileName As New OpenFileDialog
-        FileName.InitialDirectory = OpenSave_Path
-        FileName.Filter = "Image Files (PNG, JPEG, BMP, GIF, TIF)|*.png;*.jpg;*.jpeg;*.bmp;*.gif;*.tif;*.tiff"
-        FileName.Title = "OPEN a Source Image"
+        Dim OpenDialog As New OpenFileDialog
+        OpenDialog.InitialDirectory = OpenSave_Path
+        OpenDialog.Filter = "Image Files (PNG, JPEG, BMP, GIF, TIF)|*.png;*.jpg;*.jpeg;*.bmp;*.gif;*.tif;*.tiff"
+        OpenDialog.Title = "OPEN a Source Image"
         ' Cancel leaves the current image and the stored folder as they were.
-        If FileName.ShowDialog() = DialogResult.OK Then
-            OpenSave_Path = System.IO.Path.GetDirectoryName(FileName.FileName)
-            SourceImage_Open(FileName.FileName)
+        If OpenDialog.ShowDialog() = DialogResult.OK Then
+            OpenSave_Path = System.IO.Path.GetDirectoryName(OpenDialog.FileName)
+            SourceImage_Open(OpenDialog.FileName)
         End If
 
         Processing_Actions = False
