@@ -361,38 +361,29 @@ Partial Public Class Form1
     Public Function Border_Image(ByVal image_in As Bitmap) As Bitmap
         Dim B_image_width As Integer = image_in.Width
         Dim B_image_high As Integer = image_in.Height
-        ' Border_Updater rebuilds Border_Frame at this image's size. Its return value is always 0
-        ' and is not used.
+        ' Border_Updater rebuilds Border_Frame at this image's size.
         Border_Updater(B_image_width, B_image_high)
-        Dim Center_Width As Integer = B_image_width
-        Dim Center_High As Integer = B_image_high
-        Dim Center_Frame_Bmp As Bitmap = New Bitmap(Center_Width, Center_High)
+        Dim Center_Frame_Bmp As Bitmap = New Bitmap(B_image_width, B_image_high)
         Using Center_Frame_Graphic As Graphics = Graphics.FromImage(Center_Frame_Bmp)
-            Center_Frame_Graphic.DrawImage(Border_Frame, 0, 0, Center_Width, Center_High)
+            Center_Frame_Graphic.DrawImage(Border_Frame, 0, 0, B_image_width, B_image_high)
         End Using
         ' Only pixels of the key colour become transparent. BorderColor_Change sets the key to
         ' white when the picked colour equals Color.Red.
         Center_Frame_Bmp.MakeTransparent(Border_Trans)
 
-        Dim Border_Width As Integer = B_image_width
-        Dim Border_High As Integer = B_image_high
-        Dim Border_Image_Bmp As Bitmap = New Bitmap(Border_Width, Border_High)
-        ' Center_Width and Center_High equal the image size, so x1 and y1 are always 0 and the
-        ' frame covers the whole image.
-        Dim x1 As Integer = (Border_Width - Center_Width) \ 2
-        Dim y1 As Integer = (Border_High - Center_High) \ 2
+        Dim Border_Image_Bmp As Bitmap = New Bitmap(B_image_width, B_image_high)
         Using Border_Image_Graphic As Graphics = Graphics.FromImage(Border_Image_Bmp)
             ' The source image is drawn first and the keyed frame on top. The border therefore
             ' paints over the image's outer pixels rather than enlarging the image.
-            Border_Image_Graphic.DrawImage(image_in, 0, 0, Border_Width, Border_High)
-            Border_Image_Graphic.DrawImage(Center_Frame_Bmp, x1, y1, Center_Width, Center_High)
+            Border_Image_Graphic.DrawImage(image_in, 0, 0, B_image_width, B_image_high)
+            Border_Image_Graphic.DrawImage(Center_Frame_Bmp, 0, 0, B_image_width, B_image_high)
         End Using
         Border_Image = Border_Image_Bmp
         ' The returned bitmap belongs to the caller. Only the temporary frame copy is disposed
         ' here.
         Center_Frame_Bmp.Dispose()
     End Function
-    Public Function Border_Updater(ByVal b_wide As Integer, ByVal b_high As Integer) As Object
+    Public Sub Border_Updater(ByVal b_wide As Integer, ByVal b_high As Integer)
         ' Any type other than 0 or 1 falls to Case Else and gets the plain key-colour frame, so
         ' after MakeTransparent it shows no border.
         If Border_Frame IsNot Nothing Then Border_Frame.Dispose()
@@ -429,8 +420,7 @@ Partial Public Class Form1
                 NoBorder_Graphic.Dispose()
                 NoBorder_Brush.Dispose()
         End Select
-        Return (0)
-    End Function
+    End Sub
     Private Sub Border_Applied()
         Select Case Border_Type
         End Select
@@ -438,8 +428,7 @@ Partial Public Class Form1
     Private Sub BorderColor_Change(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_BorderColor.Click
         If Processing_Actions = False Then
             Processing_Actions = True
-            Dim dlgresult As Integer = ColorDialog.ShowDialog()
-            If dlgresult = Windows.Forms.DialogResult.OK Then
+            If ColorDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 ' If the border were red while the key is red, the whole outline would be made
                 ' transparent. White becomes the key in that case.
                 If ColorDialog.Color <> Color.Red Then

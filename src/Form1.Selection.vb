@@ -117,12 +117,9 @@ Partial Public Class Form1
 
     Private Sub Thumbnail_Create()
         ' Create the thumbnail image and display it
-        Dim ThumbnailImage As System.Drawing.Bitmap
         ' The thumbnail is always stretched to 480 × 360 whatever the source aspect ratio, so the
         ' X and Y multipliers differ for sources that are not 4:3.
-        ThumbnailImage = New Bitmap(SourceImage, 480, 360)
-        System.Drawing.Graphics.FromImage(ThumbnailImage).Dispose()
-        ThumbImage = ThumbnailImage
+        ThumbImage = New Bitmap(SourceImage, ThumbImage_Wide, ThumbImage_High)
         pic_Thumbnail.Image = ThumbImage
     End Sub
 
@@ -197,7 +194,7 @@ Partial Public Class Form1
         Dim SelectionBox_ToggleImage As New Bitmap(SelectionBox_Wide, SelectionBox_High)
         Dim SelectionBox_ToggleGraphics As Graphics = Drawing.Graphics.FromImage(SelectionBox_ToggleImage)
 
-        pic_SelectedArea.Size = New Point(SelectionBox_Wide, SelectionBox_High)
+        pic_SelectedArea.Size = New Size(SelectionBox_Wide, SelectionBox_High)
         pic_SelectedArea.Location = SelectionBox_Location
         ' Each call flips the outline between black and white dots.
         SelectionBox_Toggle = Not SelectionBox_Toggle
@@ -271,7 +268,7 @@ Partial Public Class Form1
 
 
     Private Sub Texture_Default()
-        ' Plays no role in the DotNet versions
+        ' Starts with a 64 x 64 selection when the image is large enough
         Processing_Actions = True
         Selection_Prev = Selection_Size
         Selection_Size = 64
@@ -372,8 +369,7 @@ Partial Public Class Form1
         Texture_TrackbarX_Choice = trk_TextureSizeWide.Value
         ' The high trackbar runs reversed. Value = Maximum gives choice 1, which is exponent 3, a
         ' size of 8.
-        Dim Texture_Trackbar_OffsetY As Integer = (trk_TextureSizeHigh.Maximum - trk_TextureSizeHigh.Value) + 1
-        Texture_TrackbarY_Choice = Texture_Trackbar_OffsetY
+        Texture_TrackbarY_Choice = (trk_TextureSizeHigh.Maximum - trk_TextureSizeHigh.Value) + 1
     End Sub
 
 

@@ -148,7 +148,7 @@ Partial Public Class Form1
                 pic_Style3.Image = Thumb_Style3
                 pic_Style4.Image = Thumb_Style4
                 'Update Texture Size Label
-                lbl_SaveSize.Text = CInt(Save_Style1.Width).ToString & " x " & CInt(Save_Style1.Height).ToString
+                lbl_SaveSize.Text = Save_Style1.Width.ToString & " x " & Save_Style1.Height.ToString
             Case (Pattern_Mode = "H")
                 Save_Style1 = HSeam_Image(Texture_Adjusted)
                 Save_Style2 = HSeam_Inverted_Image(Texture_Adjusted)
@@ -175,7 +175,7 @@ Partial Public Class Form1
                 pic_Style3.Image = Thumb_Style3
                 pic_Style4.Image = Thumb_Style4
                 'Update Texture Size Label
-                lbl_SaveSize.Text = CInt(Save_Style1.Width).ToString & " x " & CInt(Save_Style1.Height).ToString
+                lbl_SaveSize.Text = Save_Style1.Width.ToString & " x " & Save_Style1.Height.ToString
             Case (Pattern_Mode = "V")
                 Save_Style1 = VSeam_Image(Texture_Adjusted)
                 Save_Style2 = VSeam_Inverted_Image(Texture_Adjusted)
@@ -200,7 +200,7 @@ Partial Public Class Form1
                 pic_Style3.Image = Thumb_Style3
                 pic_Style4.Image = Thumb_Style4
                 'Update Texture Size Label
-                lbl_SaveSize.Text = CInt(Save_Style1.Width).ToString & " x " & CInt(Save_Style1.Height).ToString
+                lbl_SaveSize.Text = Save_Style1.Width.ToString & " x " & Save_Style1.Height.ToString
             ' Any mode other than M, H or V lands here, and only style 1 carries the texture.
             Case Else
                 'Assumes "R" as default condition
@@ -225,7 +225,7 @@ Partial Public Class Form1
                 pic_Style3.Image = Thumb_Style3
                 pic_Style4.Image = Thumb_Style4
                 'Update Texture Size Label
-                lbl_SaveSize.Text = CInt(Save_Style1.Width).ToString & " x " & CInt(Save_Style1.Height).ToString
+                lbl_SaveSize.Text = Save_Style1.Width.ToString & " x " & Save_Style1.Height.ToString
         End Select
 
         'Prepare Save image for SAVE --- fills in the correct Save_Style
@@ -259,7 +259,7 @@ Partial Public Class Form1
         'SAVE functions are disabled in the DEMO version
         If Not Program_Mode = "DEMO" Then
             'The image of the chosen style
-            Dim Save_Image As Bitmap = New Bitmap(Save_Style.Width, Save_Style.Height)
+            Dim Save_Image As Image
             'Prepare Save image for SAVE --- fills in the correct Save_Style
             Select Case True
                 Case (Style_Current = 1)
@@ -279,12 +279,12 @@ Partial Public Class Form1
             SaveDialog.Filter = "PNG Image|*.png|JPEG Image|*.jpg|Bitmap Image|*.bmp|GIF Image|*.gif|TIF|*.tif"
             SaveDialog.Title = "SAVE Your Extracted Texture"
             SaveDialog.ShowDialog()
-            ' Cancelling the dialog leaves the file name empty, so nothing is written and the stored
-            ' folder stays as it was.
+            ' Cancelling the dialog leaves the file name empty, so nothing is written and the
+            ' stored folder stays as it was.
             If Not SaveDialog.FileName = "" Then
                 ' The folder is remembered so the next save dialog opens there.
                 OpenSave_Path = Path.GetDirectoryName(SaveDialog.FileName)
-                Dim strm As FileStream = CType(SaveDialog.OpenFile(), FileStream)
+                Dim strm As Stream = SaveDialog.OpenFile()
                 ' FilterIndex is 1-based and follows the order of the Filter string. The encoder
                 ' comes from the chosen filter, not from the extension typed in the file name.
                 Select Case SaveDialog.FilterIndex

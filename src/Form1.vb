@@ -317,13 +317,11 @@ Partial Public Class Form1
         If System.IO.File.Exists(System.IO.Path.Combine(Program_Path, SourceImage_Filename)) Then
             filename = System.IO.Path.Combine(Program_Path, SourceImage_Filename)
             ' A Bitmap built from a file path keeps that file locked until the bitmap is disposed.
-            Dim image_x As New Bitmap(filename)
-            SourceImage = image_x
+            SourceImage = New Bitmap(filename)
         Else
             ' Builds a separate Bitmap from the resource instead of using the resource image
             ' directly.
-            Dim image_x As New Bitmap(My.Resources.DefaultImageNotLoaded)
-            SourceImage = image_x
+            SourceImage = New Bitmap(My.Resources.DefaultImageNotLoaded)
             ' The filename is replaced with display text, so after this SourceImage_Filename no
             ' longer names a file.
             SourceImage_Filename = "Default Image Not Available"
@@ -338,21 +336,18 @@ Partial Public Class Form1
 
     Private Sub SourceImage_InitFilename()
         Dim choice As Integer
-        Dim selection As Boolean
 
         ' Reseeds from the system timer so each start can pick a different file.
         Randomize()
         ' Rnd() returns a value in [0, 1), so this yields 1 to 3. For example, 0.99 * 3 = 2.97,
         ' Int gives 2, and adding 1 gives 3.
         choice = Int(Rnd() * 3) + 1
-        selection = True
-        ' Comparing True with (choice = 1) is the same as testing choice = 1. Exactly one branch
-        ' matches, because choice is always 1, 2 or 3.
-        If selection = (choice = 1) Then
+        ' Exactly one branch matches, because choice is always 1, 2 or 3.
+        If choice = 1 Then
             SourceImage_Filename = "TaME.png"
-        ElseIf selection = (choice = 2) Then
+        ElseIf choice = 2 Then
             SourceImage_Filename = "TaME.jpg"
-        ElseIf selection = (choice = 3) Then
+        ElseIf choice = 3 Then
             SourceImage_Filename = "TaME.bmp"
         End If
 

@@ -61,7 +61,7 @@ Public Class clsMain
         Dim pixel As Color
         For x As Integer = 0 To (image_width - 1) Step 1
             For y As Integer = 0 To (image_height - 1) Step 1
-                pixel = image_in.GetPixel(x, IIf(inverted, image_height - 1 - y, y))
+                pixel = image_in.GetPixel(x, If(inverted, image_height - 1 - y, y))
                 image_out.SetPixel(x, y, pixel)
                 image_out.SetPixel((image_out.Width - 1 - x), y, pixel)
             Next
@@ -88,7 +88,7 @@ Public Class clsMain
         Dim pixel As Color
         For x As Integer = 0 To (image_width - 1) Step 1
             For y As Integer = 0 To (image_height - 1) Step 1
-                pixel = image_in.GetPixel(IIf(inverted, image_width - 1 - x, x), y)
+                pixel = image_in.GetPixel(If(inverted, image_width - 1 - x, x), y)
                 image_out.SetPixel(x, y, pixel)
                 image_out.SetPixel(x, (image_out.Height - 1 - y), pixel)
             Next
