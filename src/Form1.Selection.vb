@@ -163,8 +163,7 @@ Partial Public Class Form1
                 Texture_Update()
                 ' A 512 selection would be clipped on the 256 × 256 preview canvas, so it gets its
                 ' own full-size canvas.
-                If Selection_Size <> 512 _
-                Then
+                If Selection_Size <> 512 Then
                     Texture_Display()
                 Else
                     Texture_Display512()
@@ -252,8 +251,7 @@ Partial Public Class Form1
                 SelectionBox_Location = New Point(ThumbImage_Xpix, ThumbImage_Ypix)
                 SourceImage_DisplayCoords()
                 Texture_Update()
-                If Selection_Size <> 512 _
-                Then
+                If Selection_Size <> 512 Then
                     Texture_Display()
                 Else
                     Texture_Display512()
@@ -404,8 +402,7 @@ Partial Public Class Form1
                 SourceImage_ValidatePixels()
                 SourceImage_DisplayCoords()
                 Texture_Update()
-                If Selection_Size <> 512 _
-                Then
+                If Selection_Size <> 512 Then
                     Texture_Display()
                 Else
                     Texture_Display512()
@@ -422,8 +419,7 @@ Partial Public Class Form1
                 Texture_Update()
                 ' Unlocked changes leave Selection_Size at the last square size, so this branch
                 ' follows that value, not SizeX or SizeY.
-                If Selection_Size <> 512 _
-                Then
+                If Selection_Size <> 512 Then
                     Texture_Display()
                 Else
                     Texture_Display512()
@@ -458,8 +454,7 @@ Partial Public Class Form1
                 SourceImage_ValidatePixels()
                 SourceImage_DisplayCoords()
                 Texture_Update()
-                If Selection_Size <> 512 _
-                Then
+                If Selection_Size <> 512 Then
                     Texture_Display()
                 Else
                     Texture_Display512()
@@ -473,8 +468,7 @@ Partial Public Class Form1
                 SourceImage_ValidatePixels()
                 SourceImage_DisplayCoords()
                 Texture_Update()
-                If Selection_Size <> 512 _
-                Then
+                If Selection_Size <> 512 Then
                     Texture_Display()
                 Else
                     Texture_Display512()
@@ -503,8 +497,7 @@ Partial Public Class Form1
         SourceImage_DisplayCoords()
         Texture_Update()
 
-        If Selection_Size <> 512 _
-        Then
+        If Selection_Size <> 512 Then
             Texture_Display()
         Else
             Texture_Display512()
@@ -680,8 +673,7 @@ Partial Public Class Form1
         If (SourceImage_Xchanged = True) Or (SourceImage_Ychanged = True) Then
             SourceImage_DisplayCoords()
             Texture_Update()
-            If Selection_Size <> 512 _
-            Then
+            If Selection_Size <> 512 Then
                 Texture_Display()
             Else
                 Texture_Display512()
@@ -723,8 +715,7 @@ Partial Public Class Form1
         If (SourceImage_Xchanged = True) Or (SourceImage_Ychanged = True) Then
             SourceImage_DisplayCoords()
             Texture_Update()
-            If Selection_Size <> 512 _
-            Then
+            If Selection_Size <> 512 Then
                 Texture_Display()
             Else
                 Texture_Display512()
@@ -763,8 +754,7 @@ Partial Public Class Form1
         If (SourceImage_Xchanged = True) Or (SourceImage_Ychanged = True) Then
             SourceImage_DisplayCoords()
             Texture_Update()
-            If Selection_Size <> 512 _
-            Then
+            If Selection_Size <> 512 Then
                 Texture_Display()
             Else
                 Texture_Display512()
@@ -803,8 +793,7 @@ Partial Public Class Form1
         If (SourceImage_Xchanged = True) Or (SourceImage_Ychanged = True) Then
             SourceImage_DisplayCoords()
             Texture_Update()
-            If Selection_Size <> 512 _
-            Then
+            If Selection_Size <> 512 Then
                 Texture_Display()
             Else
                 Texture_Display512()
@@ -846,8 +835,7 @@ Partial Public Class Form1
         If (SourceImage_Xchanged = True) Or (SourceImage_Ychanged = True) Then
             SourceImage_DisplayCoords()
             Texture_Update()
-            If Selection_Size <> 512 _
-            Then
+            If Selection_Size <> 512 Then
                 Texture_Display()
             Else
                 Texture_Display512()
@@ -886,8 +874,7 @@ Partial Public Class Form1
         If (SourceImage_Xchanged = True) Then
             SourceImage_DisplayCoords()
             Texture_Update()
-            If Selection_Size <> 512 _
-            Then
+            If Selection_Size <> 512 Then
                 Texture_Display()
             Else
                 Texture_Display512()
@@ -922,8 +909,7 @@ Partial Public Class Form1
         If (SourceImage_Xchanged = True) Then
             SourceImage_DisplayCoords()
             Texture_Update()
-            If Selection_Size <> 512 _
-            Then
+            If Selection_Size <> 512 Then
                 Texture_Display()
             Else
                 Texture_Display512()
